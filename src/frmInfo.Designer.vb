@@ -27,7 +27,7 @@ Partial Class frmInfo
         '
         Me.Label1.Location = New System.Drawing.Point(8, 8)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(296, 136)
+        Me.Label1.Size = New System.Drawing.Size(296, 104)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "FreeBatch 1.0.1" & vbNewLine & vbNewLine & _
             "FreeBatch creates a .BAT file that changes to the drive and directory of your program and starts its .EXE file." & vbNewLine & vbNewLine & _
@@ -37,7 +37,7 @@ Partial Class frmInfo
         'frmInfo
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(312, 152)
+        Me.ClientSize = New System.Drawing.Size(312, 120)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.MaximizeBox = False

@@ -21,6 +21,8 @@ Public Class FreeBatchTests
         Dim form As New frmMain
         Dim shown As New List(Of String)
         Dim failure As Exception = Nothing
+        ' A timer of its own, since the steps wait inside the boxes. Mono keeps a box's text in
+        ' msgbox_text; answering closes the box and changes OpenForms, so one box a tick.
         Dim answerer As New Timer With {.Interval = 50}
         AddHandler answerer.Tick, Sub()
                                       For Each box As Form In Application.OpenForms

@@ -42,13 +42,19 @@ Public Class frmMain
             Dim strFileName As String = FinalDirectory
 
             ' FileMode.Create replaces any existing file of the same name.
-            Dim fsOutputFile As New IO.FileStream(strFileName, IO.FileMode.Create, IO.FileAccess.Write)
-            Dim srOutputFile As New IO.StreamWriter(fsOutputFile)
+            ' A folder that does not exist, is invalid or cannot be written to is reported, and the fields stay as typed.
+            Try
+                Dim fsOutputFile As New IO.FileStream(strFileName, IO.FileMode.Create, IO.FileAccess.Write)
+                Dim srOutputFile As New IO.StreamWriter(fsOutputFile)
 
-            srOutputFile.BaseStream.Seek(0, IO.SeekOrigin.End)
-            srOutputFile.WriteLine(strOutput)
-            ' Closing the writer flushes the text and closes the FileStream too.
-            srOutputFile.Close()
+                srOutputFile.BaseStream.Seek(0, IO.SeekOrigin.End)
+                srOutputFile.WriteLine(strOutput)
+                ' Closing the writer flushes the text and closes the FileStream too.
+                srOutputFile.Close()
+            Catch ex As Exception
+                MessageBox.Show("The .BAT file could not be created: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             MessageBox.Show("The .BAT file was created!", "FreeBatch", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
             If MessageBox.Show("Would you like to create a new .BAT file?", "FreeBatch", MessageBoxButtons.YesNo, _

@@ -96,12 +96,21 @@ Public Class FreeBatchTests
     End Sub
 
     <Fact>
-    Public Sub Next_WithEmptyField_ShowsInputErrorAndWritesNothing()
+    Public Sub Next_WithEmptyFieldOrMissingFolder_ShowsErrorAndWritesNothing()
         Dim shown = Run(Sub(form)
                             Fill(form, "C:", folder, "Tool.exe", "")
                             form.cmdNext.PerformClick()
                         End Sub, DialogResult.OK)
         Assert.Equal({"Input error: Make sure everything is typed in."}, shown)
+        Dim batName As String = Nothing
+        shown = Run(Sub(form)
+                        Fill(form, "C:", folder & "\missing", "Tool.exe", "run.bat")
+                        form.cmdNext.PerformClick()
+                        batName = form.txtBATName.Text
+                    End Sub, DialogResult.OK, DialogResult.OK)
+        Assert.Equal(2, shown.Count)
+        Assert.StartsWith("The .BAT file could not be created: ", shown(1))
+        Assert.Equal("run.bat", batName)
         Assert.Empty(IO.Directory.GetFileSystemEntries(folder))
     End Sub
 

@@ -85,8 +85,8 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuIInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIInfo.Click
-        Dim HelpForm = New frmInfo
-        HelpForm.Show()
+        Dim InfoForm = New frmInfo
+        InfoForm.Show()
     End Sub
 
 

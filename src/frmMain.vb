@@ -15,7 +15,7 @@ Public Class frmMain
         If cbbDriveLetter.Text = "" Or txtDirectory.Text = "" Or txtEXEName.Text = "" Or txtBATName.Text = "" Then
             MessageBox.Show("Input error: Make sure everything is typed in.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            Dim strModifiedDirectory, FinalDirectory As String
+            Dim strModifiedDirectory, strFileName As String
 
             ' This local hides the field of the same name, which this method leaves unchanged.
             Dim strDriveLetter As String = cbbDriveLetter.Text
@@ -35,11 +35,9 @@ Public Class frmMain
                 strModifiedDirectory = strModifiedDirectory & "\"
             End If
 
-            FinalDirectory = strModifiedDirectory & strBATName
+            strFileName = strModifiedDirectory & strBATName
 
-            MsgBox(FinalDirectory)
-
-            Dim strFileName As String = FinalDirectory
+            MsgBox(strFileName)
 
             ' FileMode.Create replaces any existing file of the same name.
             ' A folder that does not exist, is invalid or cannot be written to is reported, and the fields stay as typed.

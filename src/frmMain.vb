@@ -20,7 +20,6 @@ Public Class frmMain
             ' This local hides the field of the same name, which this method leaves unchanged.
             Dim strDriveLetter As String = cbbDriveLetter.Text
             strModifiedDirectory = txtDirectory.Text
-            Dim varLength As Integer = strModifiedDirectory.Length
 
             Dim strEXEName As String = txtEXEName.Text
             Dim strBATName As String = txtBATName.Text
@@ -31,7 +30,7 @@ Public Class frmMain
 
             ' Reading the last character relies on the empty check above. Example: C:\Tools
             ' becomes C:\Tools\, and with run.bat the path is C:\Tools\run.bat.
-            If Not strModifiedDirectory(varLength - 1) = "\" Then
+            If Not strModifiedDirectory(strModifiedDirectory.Length - 1) = "\" Then
                 strModifiedDirectory = strModifiedDirectory & "\"
             End If
 
